@@ -1,0 +1,77 @@
+Imports System.Data.OleDb
+Imports DMTModel.BLL
+Imports System.Web.Script.Serialization
+Imports Datamate.Mediware.CAS.Domain
+Imports System.Web.UI
+Imports System.Web.UI.WebControls
+Imports System.Web
+
+Partial Public Class NS_ICUChart
+    Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
+
+#Region "CHECK LIST"
+    <System.Web.Services.WebMethod()> _
+    Public Shared Function GetICUChecklist(ByVal paramData As Dictionary(Of String, String)) As Dictionary(Of String, String)
+        Dim objGeneralFunction As New GenFunction
+        Dim objPTICUBLL As New Datamate.Mediware.CAS.Domain.ICUVitalSignsBLL
+        Dim dt As New DataTable
+        Dim dicAppointmentData As New Dictionary(Of String, String)
+        Dim FromDate As Date
+
+        Try
+            ' The date string must be day first, as "dd/MM/yyyy".
+            objGeneralFunction.ConvertToDate(paramData("FromDate"), FromDate, "dd/MM/yyyy")
+            
+            dt = objPTICUBLL.GetICUChecklist(paramData("IPNo"), paramData("PTNo"), FromDate)
+            ' Only the first row is read; any further rows for the same admission and date are
+            ' ignored.
+            If dt.Rows.Count > 0 Then
+                ' IIf evaluates both branches, so each column is read even when it holds DBNull; a
+                ' renamed column throws here and the whole result is lost.
+                dicAppointmentData.Add("Bath", IIf(Not IsDBNull(dt(0).Item("ICC_BATH")), dt(0).Item("ICC_BATH").ToString, "N"))
+                dicAppointmentData.Add("Foleycare", IIf(Not IsDBNull(dt(0).Item("ICC_FOLEYCARE")), dt(0).Item("ICC_FOLEYCARE").ToString, "N"))
+                dicAppointmentData.Add("Backrub", IIf(Not IsDBNull(dt(0).Item("ICC_BACKRUB")), dt(0).Item("ICC_BACKRUB").ToString, "N"))
+                dicAppointmentData.Add("IVTubingChange", IIf(Not IsDBNull(dt(0).Item("ICC_IVTUBING")), dt(0).Item("ICC_IVTUBING").ToString, "N"))
+                dicAppointmentData.Add("SiteCare", IIf(Not IsDBNull(dt(0).Item("ICC_IVSITE")), dt(0).Item("ICC_IVSITE").ToString, "N"))
+                dicAppointmentData.Add("Trachcare", IIf(Not IsDBNull(dt(0).Item("ICC_ET")), dt(0).Item("ICC_ET").ToString, ""))
+                dicAppointmentData.Add("Labwork", IIf(Not IsDBNull(dt(0).Item("ICC_XRAY")), dt(0).Item("ICC_XRAY").ToString, "N"))
+                dicAppointmentData.Add("ArterialLine", IIf(Not IsDBNull(dt(0).Item("ICC_ARTERIALLINE")), dt(0).Item("ICC_ARTERIALLINE").ToString, "N"))
+                dicAppointmentData.Add("Tansducer", IIf(Not IsDBNull(dt(0).Item("ICC_TRANSDUCER")), dt(0).Item("ICC_TRANSDUCER").ToString, "N"))
+                dicAppointmentData.Add("Equipment", IIf(Not IsDBNull(dt(0).Item("ICC_EQYIPUSED")), dt(0).Item("ICC_EQYIPUSED").ToString, "N"))
+                dicAppointmentData.Add("IVpump", IIf(Not IsDBNull(dt(0).Item("ICC_IVPUMP")), dt(0).Item("ICC_IVPUMP").ToString, "N"))
+                dicAppointmentData.Add("Pressuremonitor", IIf(Not IsDBNull(dt(0).Item("ICC_PRESSUREMON")), dt(0).Item("ICC_PRESSUREMON").ToString, ""))
+                dicAppointmentData.Add("NonInvasive", IIf(Not IsDBNull(dt(0).Item("ICC_NONINVASIVE")), dt(0).Item("ICC_NONINVASIVE").ToString, "N"))
+                dicAppointmentData.Add("BloodPressure", IIf(Not IsDBNull(dt(0).Item("ICC_BPCUFF")), dt(0).Item("ICC_BPCUFF").ToString, "N"))
+                dicAppointmentData.Add("Temperature", IIf(Not IsDBNull(dt(0).Item("ICC_TEMPMON")), dt(0).Item("ICC_TEMPMON").ToString, "N"))
+                dicAppointmentData.Add("CardiacOutput", IIf(Not IsDBNull(dt(0).Item("ICC_CARDIAC")), dt(0).Item("ICC_CARDIAC").ToString, "N"))
+                dicAppointmentData.Add("Iabp", IIf(Not IsDBNull(dt(0).Item("ICC_IABP")), dt(0).Item("ICC_IABP").ToString, "N"))
+                dicAppointmentData.Add("Glucometer", IIf(Not IsDBNull(dt(0).Item("ICC_GLUCOMETER")), dt(0).Item("ICC_GLUCOMETER").ToString, "N"))
+                dicAppointmentData.Add("SoftDiet", IIf(Not IsDBNull(dt(0).Item("ICC_DIET")), dt(0).Item("ICC_DIET").ToString, ""))
+                dicAppointmentData.Add("SpProcedure", IIf(Not IsDBNull(dt(0).Item("ICC_SpecialOrder")), dt(0).Item("ICC_SpecialOrder").ToString, ""))
+                dicAppointmentData.Add("StatOrder", IIf(Not IsDBNull(dt(0).Item("ICC_STATorders")), dt(0).Item("ICC_STATorders").ToString, ""))
+                ' ICNNO and ETT come from ICN_ columns, unlike the ICC_ columns around them.
+                dicAppointmentData.Add("ICNNO", IIf(Not IsDBNull(dt(0).Item("ICN_NO")), dt(0).Item("ICN_NO").ToString, ""))
+                dicAppointmentData.Add("ETT", IIf(Not IsDBNull(dt(0).Item("ICN_ETT")), dt(0).Item("ICN_ETT").ToString, ""))
+                dicAppointmentData.Add("ETTDAY", IIf(Not IsDBNull(dt(0).Item("ICC_ETTDAY")), dt(0).Item("ICC_ETTDAY").ToString, ""))
+                dicAppointmentData.Add("CVPLINE", IIf(Not IsDBNull(dt(0).Item("ICC_CVPLINE")), dt(0).Item("ICC_CVPLINE").ToString, ""))
+                dicAppointmentData.Add("CVPLINEDAY", IIf(Not IsDBNull(dt(0).Item("ICC_CVPLINEDAY")), dt(0).Item("ICC_CVPLINEDAY").ToString, ""))
+                dicAppointmentData.Add("FOLEYSCATH", IIf(Not IsDBNull(dt(0).Item("ICC_FOLEYSCATH")), dt(0).Item("ICC_FOLEYSCATH").ToString, ""))
+                dicAppointmentData.Add("FOLEYSDAY", IIf(Not IsDBNull(dt(0).Item("ICC_FOLEYSDAY")), dt(0).Item("ICC_FOLEYSDAY").ToString, ""))
+                dicAppointmentData.Add("PACINGCATH", IIf(Not IsDBNull(dt(0).Item("ICC_PACINGCATH")), dt(0).Item("ICC_PACINGCATH").ToString, ""))
+                dicAppointmentData.Add("PACINGCATHDAY", IIf(Not IsDBNull(dt(0).Item("ICC_PACINGCATHDAY")), dt(0).Item("ICC_PACINGCATHDAY").ToString, ""))
+                dicAppointmentData.Add("ARTLINE", IIf(Not IsDBNull(dt(0).Item("ICC_ARTLINE")), dt(0).Item("ICC_ARTLINE").ToString, ""))
+                dicAppointmentData.Add("ARTLINEDAY", IIf(Not IsDBNull(dt(0).Item("ICC_ARTLINEDAY")), dt(0).Item("ICC_ARTLINEDAY").ToString, ""))
+                dicAppointmentData.Add("Condition", IIf(Not IsDBNull(dt(0).Item("ICC_CLINICCONDITION")), dt(0).Item("ICC_CLINICCONDITION").ToString, ""))
+                dicAppointmentData.Add("Morning", IIf(Not IsDBNull(dt(0).Item("ICC_SIGNIFMORNING")), dt(0).Item("ICC_SIGNIFMORNING").ToString, ""))
+                dicAppointmentData.Add("Afternoon", IIf(Not IsDBNull(dt(0).Item("ICC_SIGNIFAFTERNOON")), dt(0).Item("ICC_SIGNIFAFTERNOON").ToString, ""))
+                dicAppointmentData.Add("Night", IIf(Not IsDBNull(dt(0).Item("ICC_SIGNIFNIGHT")), dt(0).Item("ICC_SIGNIFNIGHT").ToString, ""))
+            End If
+            Return dicAppointmentData
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+#End Region
+
+End Class
