@@ -52,9 +52,9 @@ Partial Public Class NS_ICUChart
 
             Dim oDict As New Dictionary(Of String, String)
             If dtTable.Rows.Count > 0 Then
-                oDict.Add("IvasiveLine", IIf(Not IsDBNull(dtTable(0)("IIC_INVASIVE")), dtTable(0)("IIC_INVASIVE").ToString, ""))
-                oDict.Add("Incision", IIf(Not IsDBNull(dtTable(0)("IIC_INCISIONS")), dtTable(0)("IIC_INCISIONS").ToString, ""))
-                oDict.Add("InvasiveSLNO", IIf(Not IsDBNull(dtTable(0)("IIN_SLNO")), dtTable(0)("IIN_SLNO").ToString, ""))
+                oDict.Add("IvasiveLine", IIf(Not IsDBNull(dtTable.Rows(0)("IIC_INVASIVE")), dtTable.Rows(0)("IIC_INVASIVE").ToString, ""))
+                oDict.Add("Incision", IIf(Not IsDBNull(dtTable.Rows(0)("IIC_INCISIONS")), dtTable.Rows(0)("IIC_INCISIONS").ToString, ""))
+                oDict.Add("InvasiveSLNO", IIf(Not IsDBNull(dtTable.Rows(0)("IIN_SLNO")), dtTable.Rows(0)("IIN_SLNO").ToString, ""))
             End If
             Return oDict
         Catch ex As Exception

@@ -50,4 +50,9 @@ Public Module FlowSheet
         Return Params("IPNo", "IP1", "PTNo", "PT1", "PTNO", "PT1", "FromDate", day, "ToDate", nextDay)
     End Function
 
+    ''' <summary>The values of a row under the names given, joined by "|".</summary>
+    Public Function Fields(ByVal row As IDictionary, ByVal ParamArray names As String()) As String
+        Return String.Join("|", names.Select(Function(name) row(name)))
+    End Function
+
 End Module
