@@ -9,7 +9,7 @@ Namespace Datamate.Mediware.CAS.Domain
     Public Class ICUVitalSignsBLL
 
 #Region "Vital signs, medications, intake and output"
-        ''' <summary>Stores the vitals entries of an hour; vitalType tells who charted them ("N": the nurse).</summary>
+        ''' <summary>Stores the vitals entries of an hour with the kind of entry the caller names (the flow sheet's is "N").</summary>
         Public Function SaveNSVitalSigns(ByVal vitals As List(Of ICUVitalSignsDto), ByVal vitalType As String) As Boolean
             Return SaveRows("icu_vitals", "vt_slno", vitals.Select(Function(v) New Dictionary(Of String, Object) From {
                 {"vt_slno", v.VTSLNO}, {"ip_no", v.IpNo}, {"do_code", v.DoCode}, {"us_code", v.UserCode}, {"mh_code", v.MultiHospitalCode},
