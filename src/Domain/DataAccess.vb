@@ -6,13 +6,13 @@ Namespace Datamate.Mediware.CAS.Domain
     ''' </summary>
     Friend Module DataAccess
 
-        Friend Function OpenConnection() As NpgsqlConnection
+        Private Function OpenConnection() As NpgsqlConnection
             Dim connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("ICUChart").ConnectionString)
             connection.Open()
             Return connection
         End Function
 
-        Friend Function CreateCommand(ByVal connection As NpgsqlConnection, ByVal sql As String, ByVal args As Object()) As NpgsqlCommand
+        Private Function CreateCommand(ByVal connection As NpgsqlConnection, ByVal sql As String, ByVal args As Object()) As NpgsqlCommand
             Dim command As New NpgsqlCommand(sql, connection)
             For i As Integer = 0 To args.Length - 1
                 command.Parameters.AddWithValue("p" & i, If(args(i), DBNull.Value))

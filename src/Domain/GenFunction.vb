@@ -4,7 +4,7 @@ Namespace Datamate.Mediware.CAS.Domain
     Public Class GenFunction
 
         ''' <summary>The hospital system's sign-in page, which returns to ReturnUrl once a user has signed in.</summary>
-        Public Const SignInPage As String = "~/Login.aspx"
+        Private Const SignInPage As String = "~/Login.aspx"
 
         ''' <summary>Sends a request whose session holds no user to the sign-in page.</summary>
         Public Sub CheckSession()
