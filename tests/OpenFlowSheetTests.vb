@@ -17,6 +17,8 @@ Public Class OpenFlowSheetTests
             Assert.Contains("<strong>Carl Child</strong>", html)
             Assert.Contains("M/6Years", html)
             Assert.Contains("9 Second Street", html)
+            ' Every medication slot carries the class by which the page's script collects the slots.
+            Assert.Contains("id=""txtItemSlno_4_02AM"" type=""hidden"" class=""clsMedication""", html)
         End Using
     End Sub
 

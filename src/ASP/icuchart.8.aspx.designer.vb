@@ -521,6 +521,7 @@ Partial Public Class ns_icuchart_aspx
 
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "txtItemSlno_4_02AM"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "clsMedication")
 
         Return ctrl
     End Function
