@@ -44,7 +44,7 @@ Partial Class NS_ICUChart
             objNewRow.ICN_RATE = paramData("VentilatorRate")
             objNewRow.ICN_SAO2 = paramData("Sao2")
             objNewRow.ICN_TIDALVOL = paramData("TidalValue")
-            objNewRow.US_CODE = paramData("UserCode")
+            objNewRow.US_CODE = GenFunction.SignedInUserCode()
             objNewRow.ICN_SLNO = paramData("ICNSLNO")
             objNewRow.ICN_BE = paramData("BE")
 
@@ -259,7 +259,7 @@ Partial Class NS_ICUChart
             objNewRow.IP_NO = paramData("IpNo")
             objNewRow.PT_NO = paramData("PTNo")
             objNewRow.DO_CODE = paramData("DoCode")
-            objNewRow.US_CODE = paramData("UserCode")
+            objNewRow.US_CODE = GenFunction.SignedInUserCode()
 
             objNewRow.consciousness = paramData("consciousness")
             objNewRow.openeyse = paramData("openeyse")

@@ -91,7 +91,7 @@ Partial Class NS_ICUChart
             objICUVitalSignDto15.CVP = 0
             objICUVitalSignDto15.IpNo = paramData("IpNo")
             objICUVitalSignDto15.DoCode = paramData("DoCode")
-            objICUVitalSignDto15.UserCode = paramData("UserCode")
+            objICUVitalSignDto15.UserCode = objFunc.SignedInUserCode()
             objICUVitalSignDto15.MultiHospitalCode = paramData("MhCode")
             Call objFunc.ConvertToDate(paramData("VitalDate") & ":15:00", objDatetime)
             objICUVitalSignDto15.VitalDate = objDatetime
@@ -109,7 +109,7 @@ Partial Class NS_ICUChart
             objICUVitalSignDto30.Temperatue = 0
             objICUVitalSignDto30.IpNo = paramData("IpNo")
             objICUVitalSignDto30.DoCode = paramData("DoCode")
-            objICUVitalSignDto30.UserCode = paramData("UserCode")
+            objICUVitalSignDto30.UserCode = objFunc.SignedInUserCode()
             objICUVitalSignDto30.MultiHospitalCode = paramData("MhCode")
             Call objFunc.ConvertToDate(paramData("VitalDate") & ":30:00", objDatetime)
             objICUVitalSignDto30.VitalDate = objDatetime
@@ -127,7 +127,7 @@ Partial Class NS_ICUChart
             objICUVitalSignDto45.Temperatue = 0
             objICUVitalSignDto45.IpNo = paramData("IpNo")
             objICUVitalSignDto45.DoCode = paramData("DoCode")
-            objICUVitalSignDto45.UserCode = paramData("UserCode")
+            objICUVitalSignDto45.UserCode = objFunc.SignedInUserCode()
             objICUVitalSignDto45.MultiHospitalCode = paramData("MhCode")
             Call objFunc.ConvertToDate(paramData("VitalDate") & ":45:00", objDatetime)
             objICUVitalSignDto45.VitalDate = objDatetime
@@ -145,7 +145,7 @@ Partial Class NS_ICUChart
             objICUVitalSignDto.IpNo = paramData("IpNo")
             objICUVitalSignDto.CVP = paramData("Cvp")
             objICUVitalSignDto.DoCode = paramData("DoCode")
-            objICUVitalSignDto.UserCode = paramData("UserCode")
+            objICUVitalSignDto.UserCode = objFunc.SignedInUserCode()
             objICUVitalSignDto.MultiHospitalCode = paramData("MhCode")
             If paramData("VitalDate").Substring(11, 2) = "00" Then
                 Call objFunc.ConvertToDate(paramData("VitalDate") & ":01:00", objDatetime)

@@ -16,9 +16,14 @@ Public Class DayChartTests
     End Function
 
     <Fact>
-    Public Sub InvasiveLinesAndIncisionsOfADayComeBack()
-        Assert.True(CBool(CallMethod("SaveICUInvasiveline", OnDay("20/10/2026", "InvasiveLine", "CVC right IJ", "Incision", "Midline, clean", "InsiveSlno", ""))))
-        Dim lines As Dictionary(Of String, Object) = CType(CallMethod("GetICUInvasiveLine", Params("IPNo", "IP1", "PTNo", "PT1", "FromDate", "20/10/2026")), Dictionary(Of String, Object))
+    Public Sub InvasiveLinesAndIncisionsOfADayComeBackAndACallerWithoutASessionIsRefused()
+        Dim day As Dictionary(Of String, String) = Params("IPNo", "IP1", "PTNo", "PT1", "FromDate", "20/10/2026")
+        Dim invasive As Dictionary(Of String, String) = OnDay("20/10/2026", "InvasiveLine", "CVC right IJ", "Incision", "Midline, clean", "InsiveSlno", "")
+        Assert.False(CBool(CallMethod("SaveICUInvasiveline", invasive, signedIn:=False)))
+        Assert.Empty(CType(CallMethod("GetICUInvasiveLine", day), Dictionary(Of String, Object)))
+
+        Assert.True(CBool(CallMethod("SaveICUInvasiveline", invasive)))
+        Dim lines As Dictionary(Of String, Object) = CType(CallMethod("GetICUInvasiveLine", day), Dictionary(Of String, Object))
 
         Assert.Equal("CVC right IJ|Midline, clean", Fields(lines, "IvasiveLine", "Incision"))
     End Sub

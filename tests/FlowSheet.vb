@@ -16,13 +16,20 @@ Public Module FlowSheet
         Return New HttpClient(New HttpClientHandler With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = followRedirects})
     End Function
 
-    ''' <summary>Posts {"paramData": …} to a page method and answers its "d".</summary>
-    Public Function CallMethod(ByVal method As String, ByVal paramData As Dictionary(Of String, String)) As Object
-        Using client As New HttpClient()
-            Dim body As New StringContent(Json.Serialize(New Dictionary(Of String, Object) From {{"paramData", paramData}}), Encoding.UTF8, "application/json")
-            Dim answer As String = client.PostAsync(BaseUrl & "/NS/ICUChart.aspx/" & method, body).Result.Content.ReadAsStringAsync().Result
-            Return Json.Deserialize(Of Dictionary(Of String, Object))(answer)("d")
-        End Using
+    ''' <summary>The browser of nurse U1, signed in through the sign-in page.</summary>
+    Private ReadOnly Nurse As HttpClient = SignIn()
+
+    Private Function SignIn() As HttpClient
+        Dim browser As HttpClient = NewBrowser(False)
+        GetPage(browser, "/Login.aspx?UserCode=U1&hoCode=H1")
+        Return browser
+    End Function
+
+    ''' <summary>Posts {"paramData": …} to a page method, from the nurse's browser or else from one with no session, and answers its "d".</summary>
+    Public Function CallMethod(ByVal method As String, ByVal paramData As Dictionary(Of String, String), Optional ByVal signedIn As Boolean = True) As Object
+        Dim body As New StringContent(Json.Serialize(New Dictionary(Of String, Object) From {{"paramData", paramData}}), Encoding.UTF8, "application/json")
+        Dim answer As String = If(signedIn, Nurse, NewBrowser(False)).PostAsync(BaseUrl & "/NS/ICUChart.aspx/" & method, body).Result.Content.ReadAsStringAsync().Result
+        Return Json.Deserialize(Of Dictionary(Of String, Object))(answer)("d")
     End Function
 
     ''' <summary>The rows that a page method answers.</summary>

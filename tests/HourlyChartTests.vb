@@ -27,10 +27,12 @@ Public Class HourlyChartTests
     End Sub
 
     <Fact>
-    Public Sub VentilatorSettingsAndGasesComeBack()
-        Assert.True(CBool(CallMethod("SaveVentilatorDetails", Entry("11/10/2026", "12/10/2026 02", "VentilatorMode", "SIMV", "VentilatorRate", "14",
+    Public Sub VentilatorSettingsAndGasesComeBackAndACallerWithoutASessionIsRefused()
+        Dim settings As Dictionary(Of String, String) = Entry("11/10/2026", "12/10/2026 02", "VentilatorMode", "SIMV", "VentilatorRate", "14",
             "TidalValue", "450", "PeepFirst", "5", "PeepSecond", "8", "Fio2", "40", "Ph", "7.38", "Pco2", "42", "Po2", "88", "Hco3", "24",
-            "BE", "-1", "Sao2", "96", "ICNSLNO", ""))))
+            "BE", "-1", "Sao2", "96", "ICNSLNO", "")
+        Assert.False(CBool(CallMethod("SaveVentilatorDetails", settings, signedIn:=False)))
+        Assert.True(CBool(CallMethod("SaveVentilatorDetails", settings)))
         Dim row As Dictionary(Of String, Object) = Rows("GetVentilator", ChartDay("11/10/2026")).Single()
 
         Assert.Equal("12/10/2026 02:00:00|AM|SIMV|14|450|5|8|40|7.38|42|88|24|-1|96", Fields(row, "VsdDate", "AMPM", "ICCMODE", "ICNRATE",

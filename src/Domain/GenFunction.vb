@@ -14,6 +14,13 @@ Namespace Datamate.Mediware.CAS.Domain
             End If
         End Sub
 
+        ''' <summary>The user signed in to the request's session, whom a page method saves under; throws where none is.</summary>
+        Public Function SignedInUserCode() As String
+            Dim userCode As String = CStr(HttpContext.Current.Session("UserCode"))
+            If String.IsNullOrEmpty(userCode) Then Throw New UnauthorizedAccessException("No user is signed in.")
+            Return userCode
+        End Function
+
         ''' <summary>
         ''' Reads text written exactly in the given format into value; where the text does not fit,
         ''' value is left as it was.
