@@ -52,6 +52,7 @@ Partial Class NS_ICUChart
             bReturn = VitalSignsBLL.SaveICUVentilator(objNewRow)
 
         Catch ex As Exception
+            GenFunction.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             bReturn = False
         End Try
         Return bReturn
@@ -98,6 +99,7 @@ Partial Class NS_ICUChart
             End If
             Return vitalList
         Catch ex As Exception
+            GenFunction.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
 
@@ -149,6 +151,7 @@ Partial Class NS_ICUChart
             End If
             Return vitalList
         Catch ex As Exception
+            GenFunction.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
 
@@ -191,6 +194,7 @@ Partial Class NS_ICUChart
             End If
             Return vitalList
         Catch ex As Exception
+            GenFunction.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
 
@@ -231,6 +235,7 @@ Partial Class NS_ICUChart
             End If
             Return vitalList
         Catch ex As Exception
+            GenFunction.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
 
@@ -282,6 +287,7 @@ Partial Class NS_ICUChart
             bReturn = VitalSignsBLL.SaveICUNueorological(objNewRow)
 
         Catch ex As Exception
+            GenFunction.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             bReturn = False
         End Try
         Return bReturn

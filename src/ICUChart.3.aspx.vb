@@ -48,6 +48,7 @@ Partial Class NS_ICUChart
             End If
             Return ListLineGraph
         Catch ex As Exception
+            objGen.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function
@@ -88,6 +89,7 @@ Partial Class NS_ICUChart
             objDto.GIBOWELSOUNDS = paramData("GIBOWELSOUNDS")
             Return ObjICUtemp.SaveCardioVascular(objDto)
         Catch ex As Exception
+            objGen.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
@@ -130,6 +132,7 @@ Partial Class NS_ICUChart
             End If
             Return ListLineGraph
         Catch ex As Exception
+            objGen.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function
@@ -164,6 +167,7 @@ Partial Class NS_ICUChart
             objDto.Drain_SLNO = paramData("DrainSLNO")
             Return ObjICUtemp.SaveDrain(objDto)
         Catch ex As Exception
+            objGen.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
@@ -201,6 +205,7 @@ Partial Class NS_ICUChart
             End If
             Return ListLineGraph
         Catch ex As Exception
+            objGen.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function
@@ -235,6 +240,7 @@ Partial Class NS_ICUChart
             objDto.Suction_SLNO = paramData("SuctionSLNO")
             Return ObjICUtemp.SaveICUSuction(objDto)
         Catch ex As Exception
+            objGen.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
@@ -271,6 +277,7 @@ Partial Class NS_ICUChart
             End If
             Return ListLineGraph
         Catch ex As Exception
+            objGen.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function

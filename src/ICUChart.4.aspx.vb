@@ -34,6 +34,7 @@ Partial Public Class NS_ICUChart
             Return icuBLL.SaveICUInvasiveLine(ICU)
 
         Catch ex As Exception
+            GenFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
 
@@ -58,6 +59,7 @@ Partial Public Class NS_ICUChart
             End If
             Return oDict
         Catch ex As Exception
+            GenFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
 
@@ -100,6 +102,7 @@ Partial Public Class NS_ICUChart
             Return icuBLL.SaveICUCardio(ICUCardio)
 
         Catch ex As Exception
+            GenFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
 
@@ -145,6 +148,7 @@ Partial Public Class NS_ICUChart
 
             Return oDictList
         Catch ex As Exception
+            GenFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
 
@@ -188,6 +192,7 @@ Partial Public Class NS_ICUChart
             Return icuBLL.SaveICUChecklist(ICU)
 
         Catch ex As Exception
+            GenFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
 

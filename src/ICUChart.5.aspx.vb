@@ -69,6 +69,7 @@ Partial Public Class NS_ICUChart
             End If
             Return dicAppointmentData
         Catch ex As Exception
+            objGeneralFunction.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function

@@ -52,6 +52,7 @@ Partial Public Class NS_ICUChart
 
             Return vitalsignsbll.SaveICUMedications(lstIcuMedication)
         Catch ex As Exception
+            genFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
@@ -90,6 +91,7 @@ Partial Public Class NS_ICUChart
             End If
             Return lstTableData
         Catch ex As Exception
+            genFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function
@@ -149,6 +151,7 @@ Partial Public Class NS_ICUChart
 
             Return vitalsignsbll.SaveICUIntakeOutput(lsticuIntakeOutputDto, objOutIn)
         Catch ex As Exception
+            genFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
@@ -190,6 +193,7 @@ Partial Public Class NS_ICUChart
             End If
             Return lstTableData
         Catch ex As Exception
+            genFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function
@@ -213,6 +217,7 @@ Partial Public Class NS_ICUChart
             End If
             Return lstTableData
         Catch ex As Exception
+            genFun.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function

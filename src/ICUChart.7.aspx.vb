@@ -32,6 +32,7 @@ Partial Class NS_ICUChart
             Return oIcudomain.SaveICUSoftDiet(dtNewIssue)
 
         Catch ex As Exception
+            oFunctions.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
@@ -66,6 +67,7 @@ Partial Class NS_ICUChart
             Return oICUvitalDomain.SaveICUETT(oETT)
 
         Catch ex As Exception
+            oFunctions.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
@@ -113,6 +115,7 @@ Partial Class NS_ICUChart
             End If
             Return _tempPainData
         Catch ex As Exception
+            aFucntion.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return Nothing
         End Try
     End Function
@@ -142,6 +145,7 @@ Partial Class NS_ICUChart
             Return oIcudomain.SaveICUConditionSave(objClinicCondition)
 
         Catch ex As Exception
+            oFunctions.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function

@@ -165,6 +165,7 @@ Partial Class NS_ICUChart
                 Return False
             End If
         Catch ex As Exception
+            objFunc.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
         End Try
     End Function
