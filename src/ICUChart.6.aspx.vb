@@ -342,7 +342,7 @@ Partial Public Class NS_ICUChart
             strHTML += "<td style='text-align: left;' bgcolor='#F5F5F5'>Admit Date</td>"
 
             If Not IsDBNull(dtPatient.Rows(0)("AdmitDate")) Then
-                strHTML += "<td style='text-align: left;' class='PatientDetails'><strong>" & genFun.GetDateString(CDate(dtPatient.Rows(0)("AdmitDate")), "dd/MM/yyyy hh:m:ss tt") & "</strong></td>"
+                strHTML += "<td style='text-align: left;' class='PatientDetails'><strong>" & genFun.GetDateString(CDate(dtPatient.Rows(0)("AdmitDate")), "dd/MM/yyyy hh:mm:ss tt") & "</strong></td>"
             Else
                 strHTML += "<td><strong></strong></td>"
             End If

@@ -104,11 +104,11 @@ Partial Class NS_ICUChart
                     _paininfo.Add("Medicine", IIf(IsDBNull(dr("ITC_DESC")) = False, dr("ITC_DESC").ToString(), ""))
                     If IsDBNull(dr("pad_takendate")) = False Then
                         _ScoreTime = dr("pad_takendate")
-                        _paininfo.Add("ScoreTime", _ScoreTime.ToString("HH:mm tt"))
+                        _paininfo.Add("ScoreTime", _ScoreTime.ToString("hh:mm tt"))
                     End If
                     If IsDBNull(dr("pad_takentimeIntervention")) = False Then
                         _InterventionTime = dr("pad_takentimeIntervention")
-                        _paininfo.Add("InterventionTime", _InterventionTime.ToString("HH:mm tt"))
+                        _paininfo.Add("InterventionTime", _InterventionTime.ToString("hh:mm tt"))
                     End If
                     _tempPainData.Add(_paininfo)
                 Next
