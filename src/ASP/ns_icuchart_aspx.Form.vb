@@ -7,7 +7,6 @@ Partial Public Class ns_icuchart_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlForm1() As HtmlForm
-        Dim result As HtmlForm
         Dim form As HtmlForm = New HtmlForm()
         Me.Form1 = form
         form.ID = "Form1"
@@ -620,8 +619,7 @@ Partial Public Class ns_icuchart_aspx
         ctltxtItemSlno_6_05AM = __BuildControltxtItemSlno_6_05AM()
         parser.AddParsedSubObject(ctltxtItemSlno_6_05AM)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(317099, 653153, True))
-        result = form
-        Return result
+        Return form
     End Function
 
 End Class

@@ -10,182 +10,146 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control430() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_12PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control431() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_13PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control432() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_14PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control433() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_15PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control434() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_16PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control435() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_17PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png""  >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control436() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_18PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control437() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_19PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control438() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_20PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control439() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_21PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png""  >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control440() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_22PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png""  >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control441() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_23PM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png""  >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control442() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_00AM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control443() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_01AM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png""  >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control444() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_02AM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control445() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_03AM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control446() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_04AM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control447() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <img name=""btn6AM"" id=""btn_05AM"" title=""Add Item"" class=""NewButton Addbutton clsbtSave"" src=""../Img/OK.png"" >" & vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -246,11 +210,9 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control420() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim row As HtmlTableRow = New HtmlTableRow()
             __BuildControl__control421(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
@@ -291,7 +253,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltblVitals() As HtmlTable
-            Dim result As HtmlTable
             Dim table As HtmlTable = New HtmlTable()
             tblVitals = table
             table.Width = "100%"
@@ -300,237 +261,198 @@ Namespace ASP
             CType(table, IAttributeAccessor).SetAttribute("rules", "all")
             table.ID = "tblVitals"
             __BuildControl__control8(table.Rows)
-            result = table
-            Return result
+            Return table
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemDesc_1() As HtmlInputText
-            Dim result As HtmlInputText
             Dim input As HtmlInputText = New HtmlInputText()
             txtItemDesc_1 = input
             CType(input, IAttributeAccessor).SetAttribute("type", "text")
             input.ID = "txtItemDesc_1"
             CType(input, IAttributeAccessor).SetAttribute("class", "Mandatory clsDictList jumpFocusToNext")
             CType(input, IAttributeAccessor).SetAttribute("style", "width: 79%")
-            result = input
-            Return result
+            Return input
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnItemCode_1() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hdnItemCode_1 = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnItemCode_1"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsDictList clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnItemDesc_1() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hdnItemDesc_1 = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnItemDesc_1"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_06AM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_06AM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_06AM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_07AM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_07AM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_07AM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_08AM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_08AM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_08AM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_09AM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_09AM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_09AM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_10AM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_10AM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_10AM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_11AM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_11AM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_11AM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_12PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_12PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_12PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_13PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_13PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_13PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_14PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_14PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_14PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_15PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_15PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_15PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_16PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_16PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_16PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_17PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_17PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_17PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_18PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_18PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_18PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_19PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_19PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_19PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_20PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_20PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_20PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtItemSlno_1_21PM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             txtItemSlno_1_21PM = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "txtItemSlno_1_21PM"
             CType(hidden, IAttributeAccessor).SetAttribute("class", "clsMedication")
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
     End Class

@@ -31,8 +31,7 @@ Partial Public Class ns_icuchart_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Overrides Function GetTypeHashCode() As Integer
-        Dim hashCode As Integer = 112525664
-        Return hashCode
+        Return 112525664
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
