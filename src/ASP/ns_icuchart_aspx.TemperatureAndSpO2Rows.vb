@@ -17,7 +17,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(233769,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -31,7 +31,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(234045,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -45,7 +45,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(234321,277,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -59,7 +59,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(234598,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -73,7 +73,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(234874,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -87,7 +87,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(235150,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -101,7 +101,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(235426,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -115,7 +115,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(235702,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -129,7 +129,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(235978,276,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -255,7 +255,7 @@ Partial Public Class ns_icuchart_aspx
         ctrl.Attributes("rowspan") = "4"
         Me.__BuildControl__control310(ctrl.Cells)
 
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableRow)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -269,7 +269,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                Temperature" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -283,7 +283,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                00" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -297,7 +297,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(236254,270,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -311,7 +311,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(236524,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -325,7 +325,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(236795,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -339,7 +339,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(237066,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -353,7 +353,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(237337,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -367,7 +367,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(237608,272,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -381,7 +381,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(237880,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -395,7 +395,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(238151,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -409,7 +409,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(238422,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -423,7 +423,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(238693,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -437,7 +437,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(238964,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -451,7 +451,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(239235,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -465,7 +465,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(239506,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -479,7 +479,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(239777,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -493,7 +493,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(240048,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -507,7 +507,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(240319,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -521,7 +521,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(240590,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -535,7 +535,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(240861,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -549,7 +549,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(241132,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -563,7 +563,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(241403,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -577,7 +577,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(241674,272,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -591,7 +591,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(241946,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -605,7 +605,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(242217,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -619,7 +619,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(242488,271,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -749,7 +749,7 @@ Partial Public Class ns_icuchart_aspx
         ctrl.Attributes("style") = "height: 28px"
         Me.__BuildControl__control337(ctrl.Cells)
 
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableRow)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -763,7 +763,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            SpO<sub>2</sub>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -777,7 +777,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -791,7 +791,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(242759,264,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -805,7 +805,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(243023,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -819,7 +819,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(243288,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -833,7 +833,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(243553,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -847,7 +847,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(243818,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -861,7 +861,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(244083,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -875,7 +875,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(244348,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -889,7 +889,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(244613,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -903,7 +903,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(244878,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -917,7 +917,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(245143,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
     '''<summary>
@@ -931,7 +931,7 @@ Partial Public Class ns_icuchart_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(245408,265,true))
-        Return CType(ctrl,System.Web.UI.HtmlControls.HtmlTableCell)
+        Return ctrl
     End Function
 
 End Class
