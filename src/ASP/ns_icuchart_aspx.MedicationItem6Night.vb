@@ -5,51 +5,6 @@ Namespace ASP
 Partial Public Class ns_icuchart_aspx
     Inherits Global.NS_ICUChart
 
-    '''<summary>
-    '''txtItemSlno_6_01AM control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents txtItemSlno_6_01AM As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''txtItemSlno_6_02AM control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents txtItemSlno_6_02AM As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''txtItemSlno_6_03AM control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents txtItemSlno_6_03AM As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''txtItemSlno_6_04AM control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents txtItemSlno_6_04AM As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
-    '''<summary>
-    '''txtItemSlno_6_05AM control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents txtItemSlno_6_05AM As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControltxtItemSlno_6_01AM() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
