@@ -13,23 +13,23 @@ Partial Class NS_ICUChart
 #Region "SoftDiet and any newIssue Fields"
     <WebMethod()>
     Public Shared Function SaveICUSoftDiet(paramData As Dictionary(Of String, String)) As Boolean
-        Dim dtNewIssue As New ICUSoftDietdto
+        Dim oSoftDiet As New ICUSoftDietdto
         Dim oFunctions As New GenFunction
         Dim oIcudomain As New ICUVitalSignsBLL
         Dim _ICDDate As Date
         Try
             oFunctions.ConvertToDate(paramData("IcdDate"), _ICDDate, "dd/MM/yyyy")
-            dtNewIssue.IP_NO = paramData("IpNo")
-            dtNewIssue.PT_NO = paramData("PTNo")
-            dtNewIssue.DO_CODE = paramData("DoCode")
-            dtNewIssue.US_CODE = oFunctions.SignedInUserCode()
-            dtNewIssue.SpProcedure = paramData("SpProcedure")
-            dtNewIssue.StatOrders = paramData("SatOrder")
-            dtNewIssue.SoftDiet = paramData("SoftDiet")
-            dtNewIssue.ICD_DATE = _ICDDate
-            dtNewIssue.ChartSLNO = paramData("ChartSlno")
+            oSoftDiet.IP_NO = paramData("IpNo")
+            oSoftDiet.PT_NO = paramData("PTNo")
+            oSoftDiet.DO_CODE = paramData("DoCode")
+            oSoftDiet.US_CODE = oFunctions.SignedInUserCode()
+            oSoftDiet.SpProcedure = paramData("SpProcedure")
+            oSoftDiet.StatOrders = paramData("SatOrder")
+            oSoftDiet.SoftDiet = paramData("SoftDiet")
+            oSoftDiet.ICD_DATE = _ICDDate
+            oSoftDiet.ChartSLNO = paramData("ChartSlno")
 
-            Return oIcudomain.SaveICUSoftDiet(dtNewIssue)
+            Return oIcudomain.SaveICUSoftDiet(oSoftDiet)
 
         Catch ex As Exception
             oFunctions.AddToLogFile("Method : " & Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")

@@ -64,15 +64,15 @@ Partial Public Class NS_ICUChart
         Dim fromDate As DateTime
         Dim vitalsignsbll As New ICUVitalSignsBLL()
         Dim dtICUFluids As New DataTable
-        Dim cardTime As DateTime
+        Dim toDate As DateTime
         Dim lstTableData As New List(Of Dictionary(Of String, String))
 
         Try
 
             genFun.ConvertToDate(paramData("FromDate") + " 06:00:00", fromDate, "dd/MM/yyyy HH:mm:ss")
-            genFun.ConvertToDate(paramData("ToDate") + " 05:59:00", cardTime, "dd/MM/yyyy HH:mm:ss")
+            genFun.ConvertToDate(paramData("ToDate") + " 05:59:00", toDate, "dd/MM/yyyy HH:mm:ss")
 
-            dtICUFluids = vitalsignsbll.GetICUMedications(paramData("IPNo"), paramData("PTNo"), fromDate, cardTime)
+            dtICUFluids = vitalsignsbll.GetICUMedications(paramData("IPNo"), paramData("PTNo"), fromDate, toDate)
             If dtICUFluids.Rows.Count > 0 Then
                 For Each drICUFluid As DataRow In dtICUFluids.Rows
 
@@ -163,15 +163,15 @@ Partial Public Class NS_ICUChart
         Dim fromDate As DateTime
         Dim vitalsignsbll As New ICUVitalSignsBLL()
         Dim dtICUFluids As New DataTable
-        Dim cardTime As DateTime
+        Dim toDate As DateTime
         Dim lstTableData As New List(Of Dictionary(Of String, String))
 
         Try
 
             genFun.ConvertToDate(paramData("FromDate") + " 06:00:00", fromDate, "dd/MM/yyyy HH:mm:ss")
-            genFun.ConvertToDate(paramData("ToDate") + " 05:59:00", cardTime, "dd/MM/yyyy HH:mm:ss")
+            genFun.ConvertToDate(paramData("ToDate") + " 05:59:00", toDate, "dd/MM/yyyy HH:mm:ss")
 
-            dtICUFluids = vitalsignsbll.GetICUIntake(paramData("IPNo"), fromDate, cardTime)
+            dtICUFluids = vitalsignsbll.GetICUIntake(paramData("IPNo"), fromDate, toDate)
             If dtICUFluids.Rows.Count > 0 Then
                 For Each drICUFluid As DataRow In dtICUFluids.Rows
 

@@ -20,8 +20,8 @@ Partial Public Class NS_ICUChart
         Dim icuBLL As New ICUVitalSignsBLL
         Dim ICU As New ICUInvasivelinesdto
         Try
-            Dim dtSON As Date
-            GenFun.ConvertToDate(paramData("IcdDate"), dtSON, "dd/MM/yyyy")
+            Dim dtDATE As Date
+            GenFun.ConvertToDate(paramData("IcdDate"), dtDATE, "dd/MM/yyyy")
 
             ICU.IP_NO = paramData("IpNo")
             ICU.PT_NO = paramData("PTNo")
@@ -29,7 +29,7 @@ Partial Public Class NS_ICUChart
             ICU.US_CODE = GenFun.SignedInUserCode()
             ICU.Invasivelines = paramData("InvasiveLine")
             ICU.Incision = paramData("Incision")
-            ICU.ICD_DATE = dtSON
+            ICU.ICD_DATE = dtDATE
             ICU.Invasive_SLNO = paramData("InsiveSlno")
             Return icuBLL.SaveICUInvasiveLine(ICU)
 
@@ -127,18 +127,18 @@ Partial Public Class NS_ICUChart
 
             If dtTable.Rows.Count > 0 Then
 
-                For Each dt As DataRow In dtTable.Rows
+                For Each dr As DataRow In dtTable.Rows
                     Dim oDict As New Dictionary(Of String, String)
-                    oDict.Add("RADIALLEFT", IIf(Not IsDBNull(dt("IPC_RADIALLEFT")), dt("IPC_RADIALLEFT").ToString, ""))
-                    oDict.Add("RADIALRIGHT", IIf(Not IsDBNull(dt("IPC_RADIALRIGHT")), dt("IPC_RADIALRIGHT").ToString, ""))
-                    oDict.Add("POSTERIALLEFT", IIf(Not IsDBNull(dt("IPC_POSTERIALLEFT")), dt("IPC_POSTERIALLEFT").ToString, ""))
-                    oDict.Add("POSTERIALRIGHT", IIf(Not IsDBNull(dt("IPC_POSTERIALRIGHT")), dt("IPC_POSTERIALRIGHT").ToString, ""))
-                    oDict.Add("DORSALISLEFT", IIf(Not IsDBNull(dt("IPC_DORSALISLEFT")), dt("IPC_DORSALISLEFT").ToString, ""))
-                    oDict.Add("DORSALISRIGHT", IIf(Not IsDBNull(dt("IPC_DORSALISRIGHT")), dt("IPC_DORSALISRIGHT").ToString, ""))
-                    oDict.Add("IPNSLNO", IIf(Not IsDBNull(dt("IPN_SLNO")), dt("IPN_SLNO").ToString, ""))
-                    Dim str = CDate(dt("IPD_TIME"))
-                    oDict.Add("CardDate", str.ToString("dd/MM/yyyy HH:mm:ss"))
-                    oDict.Add("AMPM", str.ToString("dd/MM/yyyy HH:mm:ss tt").Substring(20, 2).ToUpper())
+                    oDict.Add("RADIALLEFT", IIf(Not IsDBNull(dr("IPC_RADIALLEFT")), dr("IPC_RADIALLEFT").ToString, ""))
+                    oDict.Add("RADIALRIGHT", IIf(Not IsDBNull(dr("IPC_RADIALRIGHT")), dr("IPC_RADIALRIGHT").ToString, ""))
+                    oDict.Add("POSTERIALLEFT", IIf(Not IsDBNull(dr("IPC_POSTERIALLEFT")), dr("IPC_POSTERIALLEFT").ToString, ""))
+                    oDict.Add("POSTERIALRIGHT", IIf(Not IsDBNull(dr("IPC_POSTERIALRIGHT")), dr("IPC_POSTERIALRIGHT").ToString, ""))
+                    oDict.Add("DORSALISLEFT", IIf(Not IsDBNull(dr("IPC_DORSALISLEFT")), dr("IPC_DORSALISLEFT").ToString, ""))
+                    oDict.Add("DORSALISRIGHT", IIf(Not IsDBNull(dr("IPC_DORSALISRIGHT")), dr("IPC_DORSALISRIGHT").ToString, ""))
+                    oDict.Add("IPNSLNO", IIf(Not IsDBNull(dr("IPN_SLNO")), dr("IPN_SLNO").ToString, ""))
+                    Dim cardDate = CDate(dr("IPD_TIME"))
+                    oDict.Add("CardDate", cardDate.ToString("dd/MM/yyyy HH:mm:ss"))
+                    oDict.Add("AMPM", cardDate.ToString("dd/MM/yyyy HH:mm:ss tt").Substring(20, 2).ToUpper())
 
                     oDictList.Add(oDict)
                 Next
@@ -162,8 +162,8 @@ Partial Public Class NS_ICUChart
         Dim ICU As New ICUChecklistDto
         Try
 
-            Dim dtSON As Date
-            GenFun.ConvertToDate(paramData("IcdDate"), dtSON, "dd/MM/yyyy")
+            Dim dtDATE As Date
+            GenFun.ConvertToDate(paramData("IcdDate"), dtDATE, "dd/MM/yyyy")
 
             ICU.IP_NO = paramData("IpNo")
             ICU.PT_NO = paramData("PTNo")
@@ -187,7 +187,7 @@ Partial Public Class NS_ICUChart
             ICU.CardiacOutput = paramData("CardiacOutput")
             ICU.Iabp = paramData("Iabp")
             ICU.Glucometer = paramData("Glucometer")
-            ICU.ICD_DATE = dtSON
+            ICU.ICD_DATE = dtDATE
             ICU.ICN_NO = paramData("ICNNO")
             Return icuBLL.SaveICUChecklist(ICU)
 
